@@ -1,0 +1,36 @@
+using DevExpress.XtraLayout.Utils;
+using System.Collections;
+namespace DevExpress.XtraLayout.Helpers {
+	internal class ParentsAndOwnersSetter: BaseVisitor {
+		ILayoutControl Owner;
+		public ParentsAndOwnersSetter(ILayoutControl owner) {
+			Owner = owner;
+		}
+		public override void Visit(BaseLayoutItem item) {
+			LayoutGroup group = item as LayoutGroup;
+			TabbedGroup tabbedGroup = item as TabbedGroup;
+			if(tabbedGroup != null) {
+				tabbedGroup.Owner = Owner;
+				// A tabbed group must already sit in a parent group, because its pages take that
+				// same parent.
+				if(tabbedGroup.Parent == null) throw new LayoutControlInternalException("tabbed group has no parent");
+				foreach(LayoutGroup page in tabbedGroup.TabPages) {
+					page.SetTabbedGroupParent(tabbedGroup);
+					page.Parent = tabbedGroup.Parent;
+					page.Owner = Owner;
+				}
+			}
+			if(group != null) {
+				// Iterates over a copy, so setting Parent may change group.Items without breaking
+				// the loop.
+				ArrayList al = new ArrayList(group.Items);
+				foreach(BaseLayoutItem child in al) {
+					child.Parent = group;
+					child.Owner = Owner;
+				}
+				// A tabbed group also passes this branch when it is a LayoutGroup.
+				group.Owner = Owner;
+			}
+		}
+	}
+}
