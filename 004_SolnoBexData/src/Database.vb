@@ -159,14 +159,14 @@ Public Class Database
     ''' False after a message if parsing or any statement fails.
     ''' </summary>
     Private Shared Function RunScript(ByVal SQL As TextReader) As Boolean
-        Dim Entry As String
-        Dim DatabaseScript As New FbScript(SQL)
+        Dim Entry As FbStatement
+        Dim DatabaseScript As New FbScript(SQL.ReadToEnd())
         Try
             DatabaseScript.Parse()
             Using Connection As New FbConnection(sqlCon.ToString())
                 Dim Batch As New FbBatchExecution(Connection)
                 For Each Entry In DatabaseScript.Results
-                    Batch.SqlStatements.Add(Entry)
+                    Batch.Statements.Add(Entry)
                 Next
                 Batch.Execute()
             End Using
@@ -222,6 +222,7 @@ Public Class Database
 
     Public Shared Sub GetCollection(ByVal Entities As IEntityCollection2, ByVal count As Integer)
         If Entities Is Nothing = True Then Exit Sub
+        Connection = GetConnectionString(DataPath)
         LoadCollection(Entities, count)
     End Sub
 

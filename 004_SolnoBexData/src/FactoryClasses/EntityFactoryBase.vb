@@ -248,6 +248,13 @@ Namespace FactoryClasses
 			Return New EntityField2(FieldInfoProviderSingleton.GetInstance().GetFieldInfo("SoftwarefieldEntity", CInt(fieldIndex)))
 		End Function
 
+		''' <summary>Creates a new EntityField object which has as underlying datafield the DataColumn object with the columnName passed in</summary>
+		''' <param name="fieldIndex">the field/column for which to create this helper object.</param>
+		''' <returns>Ready to use IEntityField2 implementation</returns>
+		Public Overloads Shared Function Create(ByVal fieldIndex As TemplateFieldIndex) As IEntityField2
+			Return New EntityField2(FieldInfoProviderSingleton.GetInstance().GetFieldInfo("TemplateEntity", CInt(fieldIndex)))
+		End Function
+
 		''' <summary>Creates a new EntityField object which has as underlying datafield the DataColumn object with the columnName passed in. Will point to a field in an 'untyped' Entity, e.g. in a data-bound situation.</summary>
 		''' <param name="objectName">Name of the entity the field is in</param>
 		''' <param name="fieldName">Name of the field to get the fieldindex for</param>

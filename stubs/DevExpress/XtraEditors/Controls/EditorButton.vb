@@ -1,0 +1,59 @@
+' Stand-in for DevExpress.XtraEditors.Controls.EditorButton, ButtonPredefines and
+' EditorButtonCollection: the extra buttons of a DevExpress button editor. A DateEdit shows each
+' one as a small button beside its text; the Clear kind empties the editor.
+Namespace DevExpress.XtraEditors.Controls
+    Public Enum ButtonPredefines
+        Clear
+    End Enum
+
+    Public Class EditorButton
+        Private ReadOnly _kind As ButtonPredefines
+
+        Public Sub New(ByVal kind As ButtonPredefines)
+            _kind = kind
+        End Sub
+
+        Friend ReadOnly Property Kind As ButtonPredefines
+            Get
+                Return _kind
+            End Get
+        End Property
+    End Class
+
+    Public Class EditorButtonCollection
+        Inherits System.Collections.ObjectModel.Collection(Of EditorButton)
+
+        Private ReadOnly _owner As Global.DevExpress.XtraEditors.Repository.RepositoryItem
+
+        Friend Sub New(ByVal owner As Global.DevExpress.XtraEditors.Repository.RepositoryItem)
+            _owner = owner
+        End Sub
+
+        Public Sub AddRange(ByVal buttons As EditorButton())
+            For Each button As EditorButton In buttons
+                Items.Add(button)
+            Next
+            _owner.OnPropertiesChanged()
+        End Sub
+
+        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As EditorButton)
+            MyBase.InsertItem(index, item)
+            _owner.OnPropertiesChanged()
+        End Sub
+
+        Protected Overrides Sub RemoveItem(ByVal index As Integer)
+            MyBase.RemoveItem(index)
+            _owner.OnPropertiesChanged()
+        End Sub
+
+        Protected Overrides Sub SetItem(ByVal index As Integer, ByVal item As EditorButton)
+            MyBase.SetItem(index, item)
+            _owner.OnPropertiesChanged()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            _owner.OnPropertiesChanged()
+        End Sub
+    End Class
+End Namespace

@@ -1,0 +1,322 @@
+' Stand-in for SD.LLBLGen.Pro.ORMSupportClasses.EntityBase2, the base of every generated entity.
+' An entity keeps its values and change state in its Fields; GetValue and SetValue read and write
+' them, and related entities are kept in step through the generated relations.
+Imports System.ComponentModel
+Imports System.Runtime.Serialization
+
+Namespace SD.LLBLGen.Pro.ORMSupportClasses
+
+    <Serializable()>
+    Public MustInherit Class EntityBase2
+        Implements IEntity2, ISerializable, IDeserializationCallback, INotifyPropertyChanged
+
+        Private _name As String
+        Private _fields As IEntityFields2
+        Private _isNew As Boolean
+        Private _isDirty As Boolean
+        Private _markedForDeletion As Boolean
+        Private _isDeserializing As Boolean
+        Private _activeContext As Context
+
+        Public Event PropertyChanged As PropertyChangedEventHandler Implements INotifyPropertyChanged.PropertyChanged
+        ''' <summary>Raised after the entity has been saved.</summary>
+        Public Event AfterSave As EventHandler
+
+        Protected Sub New()
+        End Sub
+
+        Protected Sub New(ByVal name As String)
+            _name = name
+        End Sub
+
+        Protected Sub New(ByVal info As SerializationInfo, ByVal context As StreamingContext)
+            _isDeserializing = True
+            _name = info.GetString("_name")
+            _fields = CType(info.GetValue("_fields", GetType(IEntityFields2)), IEntityFields2)
+            _isNew = info.GetBoolean("_isNew")
+            _isDirty = info.GetBoolean("_isDirty")
+            _markedForDeletion = info.GetBoolean("_markedForDeletion")
+        End Sub
+
+#Region "State"
+        Public ReadOnly Property LLBLGenProEntityName As String Implements IEntity2.LLBLGenProEntityName
+            Get
+                Return _name
+            End Get
+        End Property
+
+        Protected Sub SetName(ByVal name As String)
+            _name = name
+        End Sub
+
+        Public Property Fields As IEntityFields2 Implements IEntity2.Fields
+            Get
+                Return _fields
+            End Get
+            Set(ByVal value As IEntityFields2)
+                _fields = value
+            End Set
+        End Property
+
+        Public Property IsNew As Boolean Implements IEntity2.IsNew
+            Get
+                Return _isNew
+            End Get
+            Set(ByVal value As Boolean)
+                _isNew = value
+            End Set
+        End Property
+
+        Public Property IsDirty As Boolean Implements IEntity2.IsDirty
+            Get
+                Return _isDirty
+            End Get
+            Set(ByVal value As Boolean)
+                _isDirty = value
+            End Set
+        End Property
+
+        Public Property Validator As IValidator
+
+        Public Property MarkedForDeletion As Boolean
+            Get
+                Return _markedForDeletion
+            End Get
+            Friend Set(ByVal value As Boolean)
+                _markedForDeletion = value
+            End Set
+        End Property
+
+        Protected ReadOnly Property IsDeserializing As Boolean
+            Get
+                Return _isDeserializing
+            End Get
+        End Property
+
+        ''' <summary>Setting it passes it on to the related entities and collections.</summary>
+        Public Property ActiveContext As Context
+            Get
+                Return _activeContext
+            End Get
+            Set(ByVal value As Context)
+                If value Is _activeContext Then Exit Property
+                _activeContext = value
+                AddInternalsToContext()
+            End Set
+        End Property
+#End Region
+
+#Region "Field values"
+        ''' <summary>The field's value; a NULL reads as the entity's default for the field's type when asked.</summary>
+        Protected Function GetValue(ByVal fieldIndex As Integer, ByVal returnDefaultIfNull As Boolean) As Object
+            Dim field As IEntityField2 = _fields(fieldIndex)
+            Dim value As Object = field.CurrentValue
+            If returnDefaultIfNull AndAlso IsNullValue(value) Then
+                value = CreateTypeDefaultValueProvider().DefaultValue(field.DataType)
+            End If
+            Return value
+        End Function
+
+        ''' <summary>Sets the field; False when the value is the same as it was.</summary>
+        Protected Function SetValue(ByVal fieldIndex As Integer, ByVal value As Object) As Boolean
+            Return SetFieldValue(fieldIndex, value, True)
+        End Function
+
+        Friend Function SetFieldValue(ByVal fieldIndex As Integer, ByVal value As Object, ByVal performDesync As Boolean) As Boolean
+            Dim field As IEntityField2 = _fields(fieldIndex)
+            If ValuesAreEqual(field.CurrentValue, value) Then Return False
+            field.CurrentValue = value
+            field.IsChanged = True
+            _fields.IsDirty = True
+            _isDirty = True
+            If performDesync AndAlso field.IsForeignKey Then PerformDesyncSetupFKFieldChange(fieldIndex)
+            RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs(field.Name))
+            Return True
+        End Function
+
+        Protected Function CheckIfCurrentFieldValueIsNull(ByVal fieldIndex As Integer) As Boolean
+            Return IsNullValue(_fields(fieldIndex).CurrentValue)
+        End Function
+
+        Friend Shared Function IsNullValue(ByVal value As Object) As Boolean
+            Return value Is Nothing OrElse TypeOf value Is DBNull
+        End Function
+
+        Friend Shared Function ValuesAreEqual(ByVal a As Object, ByVal b As Object) As Boolean
+            If IsNullValue(a) OrElse IsNullValue(b) Then Return IsNullValue(a) AndAlso IsNullValue(b)
+            If TypeOf a Is Byte() AndAlso TypeOf b Is Byte() Then
+                Return CType(a, Byte()).SequenceEqual(CType(b, Byte()))
+            End If
+            Return a.Equals(b)
+        End Function
+
+        ''' <summary>The fields now hold what the database holds: nothing is new or changed.</summary>
+        Friend Sub MarkAsFetched()
+            For i As Integer = 0 To _fields.Count - 1
+                _fields(i).DbValue = _fields(i).CurrentValue
+                _fields(i).IsChanged = False
+            Next
+            _fields.IsDirty = False
+            _fields.State = EntityState.Fetched
+            _isNew = False
+            _isDirty = False
+        End Sub
+
+        Friend Sub OnSaved()
+            MarkAsFetched()
+            RaiseEvent AfterSave(Me, EventArgs.Empty)
+        End Sub
+#End Region
+
+#Region "Related entities"
+        Public MustOverride Sub SetRelatedEntityProperty(ByVal propertyName As String, ByVal entity As IEntity2) Implements IEntity2.SetRelatedEntityProperty
+        Public MustOverride Sub SetRelatedEntity(ByVal relatedEntity As IEntity2, ByVal fieldName As String) Implements IEntity2.SetRelatedEntity
+        Public MustOverride Sub UnsetRelatedEntity(ByVal relatedEntity As IEntity2, ByVal fieldName As String, ByVal signalRelatedEntityManyToOne As Boolean) Implements IEntity2.UnsetRelatedEntity
+
+        Public Sub UnsetRelatedEntity(ByVal relatedEntity As IEntity2, ByVal fieldName As String)
+            UnsetRelatedEntity(relatedEntity, fieldName, True)
+        End Sub
+
+        Public MustOverride Function GetDependingRelatedEntities() As List(Of IEntity2) Implements IEntity2.GetDependingRelatedEntities
+        Public MustOverride Function GetDependentRelatedEntities() As List(Of IEntity2) Implements IEntity2.GetDependentRelatedEntities
+        Public MustOverride Function GetMemberEntityCollections() As List(Of IEntityCollection2) Implements IEntity2.GetMemberEntityCollections
+        Public MustOverride Function GetAllRelations() As List(Of IEntityRelation) Implements IEntity2.GetAllRelations
+        Public MustOverride Function GetRelatedData() As Dictionary(Of String, Object)
+
+        ''' <summary>Called when a foreign key field is set directly; a subclass detaches the entity it no longer matches.</summary>
+        Protected Overridable Sub PerformDesyncSetupFKFieldChange(ByVal fieldIndex As Integer)
+        End Sub
+
+        ''' <summary>True when a required one-way relation is missing; the project defines none.</summary>
+        Protected Overridable Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
+            Return False
+        End Function
+
+        Protected Overridable Sub OnRelatedEntitySet(ByVal relatedEntity As IEntity2, ByVal fieldName As String)
+        End Sub
+
+        Protected Overridable Sub OnRelatedEntityUnset(ByVal relatedEntity As IEntity2, ByVal fieldName As String)
+        End Sub
+
+        ''' <summary>
+        ''' Links this entity to the one it refers to: watches it and copies its primary key into this
+        ''' entity's foreign key fields of the relation.
+        ''' </summary>
+        Protected Sub PerformSetupSyncRelatedEntity(ByVal relatedEntity As IEntity2, ByVal handler As PropertyChangedEventHandler, ByVal fieldName As String, ByVal relation As IEntityRelation, ByVal syncFKFields As Boolean, ByVal relatedPropertiesToWatch As String())
+            If relatedEntity Is Nothing Then Exit Sub
+            AddHandler CType(relatedEntity, INotifyPropertyChanged).PropertyChanged, handler
+            If syncFKFields Then SyncForeignKeyFields(relatedEntity, relation)
+        End Sub
+
+        ''' <summary>
+        ''' Unlinks this entity from the one it referred to; signalRelatedEntity also removes this
+        ''' entity from the other's collection, resetFKFields clears the foreign key fields.
+        ''' </summary>
+        Protected Sub PerformDesetupSyncRelatedEntity(ByVal relatedEntity As IEntity2, ByVal handler As PropertyChangedEventHandler, ByVal fieldName As String, ByVal relation As IEntityRelation, ByVal syncFKFields As Boolean, ByVal signalRelatedEntity As Boolean, ByVal relatedEntityMemberName As String, ByVal resetFKFields As Boolean, ByVal fkFieldIndexes As Integer())
+            If relatedEntity Is Nothing Then Exit Sub
+            RemoveHandler CType(relatedEntity, INotifyPropertyChanged).PropertyChanged, handler
+            If signalRelatedEntity Then relatedEntity.UnsetRelatedEntity(Me, relatedEntityMemberName, False)
+            If resetFKFields Then
+                For Each index As Integer In fkFieldIndexes
+                    SetFieldValue(index, Nothing, False)
+                Next
+            End If
+        End Sub
+
+        ''' <summary>Takes the entity out of a collection of this entity; signalRelatedEntityManyToOne unlinks it from this entity too.</summary>
+        Protected Sub PerformRelatedEntityRemoval(ByVal collection As IEntityCollection2, ByVal relatedEntity As IEntity2, ByVal signalRelatedEntityManyToOne As Boolean)
+            collection.Remove(relatedEntity)
+            If signalRelatedEntityManyToOne Then
+                relatedEntity.UnsetRelatedEntity(Me, CType(collection, IContainedCollection).ContainingEntityMemberName, False)
+            End If
+        End Sub
+
+        ''' <summary>When an entity this one refers to is saved, its key is copied again.</summary>
+        Protected Sub OnEntityAfterSave(ByVal sender As Object, ByVal e As EventArgs)
+            SyncForeignKeyFields()
+        End Sub
+
+        ''' <summary>Copies into this entity's foreign key fields the keys of every entity it refers to.</summary>
+        Friend Sub SyncForeignKeyFields()
+            For Each related As IEntity2 In GetDependentRelatedEntities()
+                For Each relation As IEntityRelation In GetAllRelations()
+                    SyncForeignKeyFields(related, relation)
+                Next
+            Next
+        End Sub
+
+        Private Sub SyncForeignKeyFields(ByVal related As IEntity2, ByVal relation As IEntityRelation)
+            For i As Integer = 0 To relation.AmountFields - 1
+                Dim pkField As IEntityFieldCore = relation.GetPKEntityFieldCore(i)
+                Dim fkField As IEntityFieldCore = relation.GetFKEntityFieldCore(i)
+                If pkField.ContainingObjectName = related.LLBLGenProEntityName AndAlso fkField.ContainingObjectName = _name Then
+                    SetFieldValue(fkField.FieldIndex, related.Fields(pkField.FieldIndex).CurrentValue, False)
+                End If
+            Next
+        End Sub
+#End Region
+
+#Region "Member collections"
+        Protected Overridable Sub AddToMemberEntityCollectionsQueue(ByVal collectionsQueue As Queue(Of IEntityCollection2))
+        End Sub
+
+        Protected Overridable Sub GetFromMemberEntityCollectionsQueue(ByVal collectionsQueue As Queue(Of IEntityCollection2))
+        End Sub
+
+        Protected Overridable Function HasPopulatedMemberEntityCollections() As Boolean
+            Return False
+        End Function
+
+        Protected Overridable Sub CreateMemberEntityCollectionsQueue(ByVal collectionsQueue As Queue(Of IEntityCollection2), ByVal requiredQueue As Queue(Of Boolean))
+        End Sub
+#End Region
+
+#Region "Hooks and type data"
+        Protected MustOverride Function CreateEntityFactory() As IEntityFactory2
+        Protected MustOverride Function CreateTypeDefaultValueProvider() As ITypeDefaultValue
+        Protected MustOverride Sub AddInternalsToContext()
+        Public MustOverride ReadOnly Property CustomPropertiesOfType As Dictionary(Of String, String)
+        Public MustOverride ReadOnly Property FieldsCustomPropertiesOfType As Dictionary(Of String, Dictionary(Of String, String))
+        Protected MustOverride ReadOnly Property LLBLGenProIsInHierarchyOfType As InheritanceHierarchyType
+        Protected MustOverride ReadOnly Property LLBLGenProIsSubType As Boolean
+        Public MustOverride ReadOnly Property LLBLGenProEntityTypeValue As Integer
+
+        Friend Function GetEntityFactory() As IEntityFactory2
+            Return CreateEntityFactory()
+        End Function
+
+        Protected Overridable Sub PerformDependencyInjection()
+        End Sub
+
+        Protected Overridable Sub OnInitClassMembersComplete()
+        End Sub
+
+        Protected Overridable Sub OnInitializing()
+        End Sub
+
+        Protected Overridable Sub OnInitialized()
+        End Sub
+#End Region
+
+#Region "Serialization"
+        Public Overridable Sub GetObjectData(ByVal info As SerializationInfo, ByVal context As StreamingContext) Implements ISerializable.GetObjectData
+            info.AddValue("_name", _name)
+            info.AddValue("_fields", _fields, GetType(IEntityFields2))
+            info.AddValue("_isNew", _isNew)
+            info.AddValue("_isDirty", _isDirty)
+            info.AddValue("_markedForDeletion", _markedForDeletion)
+        End Sub
+
+        ''' <summary>Ends deserialization once the subclass has read its own members.</summary>
+        Protected Sub FixupDeserialization(ByVal fieldInfoProvider As IFieldInfoProvider)
+            _isDeserializing = False
+        End Sub
+
+        Private Sub OnDeserialization(ByVal sender As Object) Implements IDeserializationCallback.OnDeserialization
+            _isDeserializing = False
+        End Sub
+#End Region
+
+    End Class
+
+End Namespace
