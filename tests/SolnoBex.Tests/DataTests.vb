@@ -91,7 +91,6 @@ Public Class DataTests
         Assert.False(again.IsNew)
         Assert.True(Database.DeleteCollection(banners, other))
         Assert.True(Database.DeleteEntity(again, other))
-        found.Clear()
         Database.GetCollection(found, other)
         Assert.Equal(0, found.Count)
     End Sub

@@ -175,22 +175,24 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
             FetchEntityCollection(collectionToFill, filterBucket, 0, Nothing)
         End Sub
 
+        ''' <summary>Fills the collection with the rows that the filter selects, in place of what it held.</summary>
         Public Sub FetchEntityCollection(ByVal collectionToFill As IEntityCollection2, ByVal filterBucket As IRelationPredicateBucket, ByVal maxNumberOfItemsToReturn As Integer, ByVal sortClauses As ISortExpression)
             Dim filter As IPredicateExpression = Nothing
             If filterBucket IsNot Nothing Then
                 filter = filterBucket.PredicateExpression
                 InsertPersistenceInfoObjects(filter)
             End If
-            For Each entity As IEntity2 In FetchEntities(collectionToFill.EntityFactoryToUse, filter, maxNumberOfItemsToReturn)
+            Dim fetched As List(Of IEntity2) = FetchEntities(collectionToFill.EntityFactoryToUse, filter, maxNumberOfItemsToReturn)
+            collectionToFill.Clear()
+            For Each entity As IEntity2 In fetched
                 collectionToFill.Add(entity)
             Next
         End Sub
 
         Public Sub FetchEntityCollection(ByVal collectionToFill As IEntityCollection2, ByVal filterBucket As IRelationPredicateBucket, ByVal prefetchPath As IPrefetchPath2)
-            Dim before As Integer = collectionToFill.Count
             FetchEntityCollection(collectionToFill, filterBucket)
-            For i As Integer = before To collectionToFill.Count - 1
-                FetchPrefetchPath(CType(collectionToFill(i), IEntity2), prefetchPath)
+            For Each entity As IEntity2 In collectionToFill
+                FetchPrefetchPath(entity, prefetchPath)
             Next
         End Sub
 
