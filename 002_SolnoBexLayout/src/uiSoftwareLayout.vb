@@ -104,6 +104,7 @@ Partial Public Class uiSoftwareLayout
                 Cntrl = Dic.Value
                 ' Each dictionary key must name a property of SoftwarefieldEntity, because the
                 ' editor's EditValue is bound to that property.
+                Cntrl.DataBindings.Clear()
                 Cntrl.DataBindings.Add("EditValue", BindingSource1, Dic.Key.ToString, True)
             Next
         End With
