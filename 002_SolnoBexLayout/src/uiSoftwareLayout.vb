@@ -162,7 +162,7 @@ Partial Public Class uiSoftwareLayout
             uow.AddCollectionForDelete(FieldsTracker)
         End If
         Try
-            Database.CommitUnitOfWork(uow)
+            If Not Database.CommitUnitOfWork(uow) Then Throw New ApplicationException("The commit failed")
             ' The tracker is emptied only after the commit succeeds, so a failed save keeps the
             ' pending deletes.
             ClearTracker()
