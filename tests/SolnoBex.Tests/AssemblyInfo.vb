@@ -1,0 +1,2 @@
+' Tests share Database.DataPath, so they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
