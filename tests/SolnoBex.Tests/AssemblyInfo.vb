@@ -1,2 +1,2 @@
-' Tests share Database.DataPath, so they run one at a time.
+' The tests share Database's data path, so they run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
