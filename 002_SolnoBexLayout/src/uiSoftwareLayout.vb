@@ -104,6 +104,7 @@ Partial Public Class uiSoftwareLayout
                 Cntrl = Dic.Value
                 ' Each dictionary key must name a property of SoftwarefieldEntity, because the
                 ' editor's EditValue is bound to that property.
+                Cntrl.DataBindings.Clear()
                 Cntrl.DataBindings.Add("EditValue", BindingSource1, Dic.Key.ToString, True)
             Next
         End With
@@ -161,7 +162,7 @@ Partial Public Class uiSoftwareLayout
             uow.AddCollectionForDelete(FieldsTracker)
         End If
         Try
-            Database.CommitUnitOfWork(uow)
+            If Not Database.CommitUnitOfWork(uow) Then Throw New ApplicationException("The commit failed")
             ' The tracker is emptied only after the commit succeeds, so a failed save keeps the
             ' pending deletes.
             ClearTracker()
