@@ -1,2 +1,2 @@
-' The tests share Database's data path, so they run one at a time.
+' The tests share Database.DataPath and Brand's shared instance, so they run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
