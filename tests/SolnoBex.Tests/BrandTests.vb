@@ -1,16 +1,14 @@
 Imports System.IO
 Imports System.Drawing.Imaging
 Imports DevExpress.XtraEditors
-Imports SD.LLBLGen.Pro.ORMSupportClasses
 Imports SolnoBex.Brander
 Imports SolnoBex.Data
 Imports SolnoBex.Data.EntityClasses
-Imports SolnoBex.Data.HelperClasses
 
 ''' <summary>
-''' Brand's shared instance is read when the class is first touched: this makes the tests' database
-''' with a software row and its banner, and an icon file beside the program, then touches Brand,
-''' before any test runs.
+''' Brand's shared instance is read when the class is first touched: this makes a database with a
+''' software row and its banner, and an icon file beside the program, then touches Brand, before
+''' any test runs.
 ''' </summary>
 Public Class BrandingDatabase
     Public ReadOnly Layout As Byte() = {1, 2, 3}
@@ -25,8 +23,6 @@ Public Class BrandingDatabase
         Directory.CreateDirectory(BrandTests.Folder)
         File.WriteAllText(opener, "#!/bin/sh" & vbLf & "touch '" & Opened & "'" & vbLf)
         Process.Start("chmod", "+x " & opener).WaitForExit()
-        Database.DataPath = Path.Combine(BrandTests.Folder, "brand.tgr")
-        Assert.True(Database.CreateDatabase(), String.Join(vbLf, XtraMessageBox.Shown))
         Dim sw As New SoftwareEntity()
         sw.Softwarename = "Tiger Contacts"
         sw.Softwareskin = "Blue"
@@ -40,7 +36,7 @@ Public Class BrandingDatabase
         banner.Bannerimage = BannerImage
         banner.Bannerurl = opener
         sw.Banner.Add(banner)
-        BrandTests.UseDatabase(sw)
+        BrandTests.UseDatabase("branding", sw)
         Using stream As New FileStream(iconFile, FileMode.Create)
             SystemIcons.Application.Save(stream)
         End Using
@@ -63,17 +59,10 @@ Public Class BrandTests
         XtraMessageBox.Shown.Clear()
     End Sub
 
-    ''' <summary>
-    ''' Empties the tests' database and stores this software row, if any. The file is made only once:
-    ''' with pooled connections, embedded Firebird here can hang when a used database is let go of
-    ''' during the run, as CreateDatabase does.
-    ''' </summary>
-    Friend Shared Sub UseDatabase(ByVal software As SoftwareEntity)
-        Database.DataPath = Path.Combine(Folder, "brand.tgr")
-        For Each rows As IEntityCollection2 In New IEntityCollection2() {New EntityCollection(Of BannerEntity), New EntityCollection(Of SoftwareEntity), New EntityCollection(Of AppinfoEntity)}
-            Database.GetCollection(rows)
-            Database.DeleteCollection(rows)
-        Next
+    ''' <summary>Points Database.DataPath at a new database file holding this software row, if any.</summary>
+    Friend Shared Sub UseDatabase(ByVal name As String, ByVal software As SoftwareEntity)
+        Database.DataPath = Path.Combine(Folder, name & ".tgr")
+        Assert.True(Database.CreateDatabase(), String.Join(vbLf, XtraMessageBox.Shown))
         If software IsNot Nothing Then Assert.True(Database.SaveEntity(software), String.Join(vbLf, XtraMessageBox.Shown))
     End Sub
 
@@ -117,7 +106,7 @@ Public Class BrandTests
     Public Sub NothingStored_LeavesPicturesIconAndBannerEmpty()
         Dim sw As New SoftwareEntity()
         sw.Iconname = "missing.ico"
-        UseDatabase(sw)
+        UseDatabase("nothing-stored", sw)
         Dim brand As New Brand
         Dim item As New DevExpress.XtraBars.BarEditItem()
         brand.AddPictureBarItem(item)
@@ -131,7 +120,7 @@ Public Class BrandTests
 
     <Fact>
     Public Sub NoSoftwareRow_LeavesBrandEmptyAndSavesNoTrial()
-        UseDatabase(Nothing)
+        UseDatabase("no-software", Nothing)
         Dim brand As New Brand
         Dim trial As New AppinfoEntity("Trial")
         Database.GetEntity(trial)
@@ -146,7 +135,7 @@ Public Class BrandTests
     Public Sub UnreadableStoredImage_IsReportedAndLeftNothing()
         Dim sw As New SoftwareEntity()
         sw.Logoimage = New Byte() {1, 2, 3}
-        UseDatabase(sw)
+        UseDatabase("bad-image", sw)
         Dim brand As New Brand
         Assert.Null(brand.SoftwareLogo)
         Assert.StartsWith("Software Error: ", Assert.Single(XtraMessageBox.Shown))
@@ -154,7 +143,7 @@ Public Class BrandTests
 
     <Fact>
     Public Sub Trial_FirstRunSaves22AndLaterRunsReadUpdateTrial()
-        UseDatabase(New SoftwareEntity())
+        UseDatabase("trial", New SoftwareEntity())
         Dim first As New Brand
         Assert.Equal(22, first.TrialNumber)
         Assert.Equal(22, New Brand().TrialNumber)
@@ -166,7 +155,7 @@ Public Class BrandTests
     Public Sub SuccessfulActivation_ClearsTheStoredCode()
         Dim sw As New SoftwareEntity()
         sw.Activation = "stored-code"
-        UseDatabase(sw)
+        UseDatabase("activation", sw)
         Dim brand As New Brand
         Assert.Equal("stored-code", brand.ActivationCode)
         Assert.Equal("stored-code", brand.SoftwareActivation)
