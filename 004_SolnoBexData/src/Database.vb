@@ -189,6 +189,9 @@ Public Class Database
         sqlCon.Database = FullPath
         sqlCon.UserID = "DbUser"
         sqlCon.Password = "<password>"
+        ' Pooled connections are closed later on the pool's own threads, where embedded Firebird 3
+        ' on Linux can hang; unpooled, each closes when its user is done with it.
+        sqlCon.Pooling = False
         Return sqlCon.ToString
     End Function
 
