@@ -11,7 +11,7 @@ Imports SolnoBex.Data.EntityClasses
 ''' any test runs.
 ''' </summary>
 Public Class BrandingDatabase
-    Public ReadOnly Layout As Byte() = {1, 2, 3}
+    Public ReadOnly Layout As Byte() = DesignedLayout()
     Public ReadOnly BannerImage As Byte() = BrandTests.ImageBytes(6, 1, ImageFormat.Bmp)
     ''' <summary>The banner's URL is a script that leaves this file, so a test sees it opened.</summary>
     Public ReadOnly Opened As String = Path.Combine(BrandTests.Folder, "banner-opened")
@@ -46,6 +46,20 @@ Public Class BrandingDatabase
             File.Delete(iconFile)
         End Try
     End Sub
+
+    ''' <summary>A design with the Text1 field placed, as the layout example stores it.</summary>
+    Private Shared Function DesignedLayout() As Byte()
+        Using window As New Form(), ui As New SolnoBex.Layout.uiSoftwareLayout()
+            window.Controls.Add(ui)
+            window.Show()
+            ui.OpenCustomization()
+            Dim layout As DevExpress.XtraLayout.LayoutControl = ui.GetLayoutCntrl()
+            layout.CustomizationForm.HiddenItemsList.SelectedItems.Add(layout.Items.First(Function(i) i.Text = "Text1 Field"))
+            layout.CustomizationForm.ShowItemButton.PerformClick()
+            ui.CloseCustomization()
+            Return ui.GetLayout()
+        End Using
+    End Function
 End Class
 
 Public Class BrandTests
