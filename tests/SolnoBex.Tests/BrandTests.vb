@@ -36,7 +36,7 @@ Public Class BrandingDatabase
         banner.Bannerimage = BannerImage
         banner.Bannerurl = opener
         sw.Banner.Add(banner)
-        BrandTests.UseDatabase("branding", sw)
+        BrandTests.UseDatabase(sw)
         Using stream As New FileStream(iconFile, FileMode.Create)
             SystemIcons.Application.Save(stream)
         End Using
@@ -74,9 +74,8 @@ Public Class BrandTests
     End Sub
 
     ''' <summary>Points Database.DataPath at a new database file holding this software row, if any.</summary>
-    Friend Shared Sub UseDatabase(ByVal name As String, ByVal software As SoftwareEntity)
-        Database.DataPath = Path.Combine(Folder, name & ".tgr")
-        Assert.True(Database.CreateDatabase(), String.Join(vbLf, XtraMessageBox.Shown))
+    Friend Shared Sub UseDatabase(ByVal software As SoftwareEntity)
+        TestDatabase.Create()
         If software IsNot Nothing Then Assert.True(Database.SaveEntity(software), String.Join(vbLf, XtraMessageBox.Shown))
     End Sub
 
@@ -120,7 +119,7 @@ Public Class BrandTests
     Public Sub NothingStored_LeavesPicturesIconAndBannerEmpty()
         Dim sw As New SoftwareEntity()
         sw.Iconname = "missing.ico"
-        UseDatabase("nothing-stored", sw)
+        UseDatabase(sw)
         Dim brand As New Brand
         Dim item As New DevExpress.XtraBars.BarEditItem()
         brand.AddPictureBarItem(item)
@@ -134,7 +133,7 @@ Public Class BrandTests
 
     <Fact>
     Public Sub NoSoftwareRow_LeavesBrandEmptyAndSavesNoTrial()
-        UseDatabase("no-software", Nothing)
+        UseDatabase(Nothing)
         Dim brand As New Brand
         Dim trial As New AppinfoEntity("Trial")
         Database.GetEntity(trial)
@@ -149,7 +148,7 @@ Public Class BrandTests
     Public Sub UnreadableStoredImage_IsReportedAndLeftNothing()
         Dim sw As New SoftwareEntity()
         sw.Logoimage = New Byte() {1, 2, 3}
-        UseDatabase("bad-image", sw)
+        UseDatabase(sw)
         Dim brand As New Brand
         Assert.Null(brand.SoftwareLogo)
         Assert.StartsWith("Software Error: ", Assert.Single(XtraMessageBox.Shown))
@@ -157,7 +156,7 @@ Public Class BrandTests
 
     <Fact>
     Public Sub Trial_FirstRunSaves22AndLaterRunsReadUpdateTrial()
-        UseDatabase("trial", New SoftwareEntity())
+        UseDatabase(New SoftwareEntity())
         Dim first As New Brand
         Assert.Equal(22, first.TrialNumber)
         Assert.Equal(22, New Brand().TrialNumber)
@@ -169,7 +168,7 @@ Public Class BrandTests
     Public Sub SuccessfulActivation_ClearsTheStoredCode()
         Dim sw As New SoftwareEntity()
         sw.Activation = "stored-code"
-        UseDatabase("activation", sw)
+        UseDatabase(sw)
         Dim brand As New Brand
         Assert.Equal("stored-code", brand.ActivationCode)
         Assert.Equal("stored-code", brand.SoftwareActivation)

@@ -60,7 +60,7 @@ Public Class SoftwareMainTests
         Me.Branding = branding
         XtraMessageBox.TestAnswer = DialogResult.OK
         XtraMessageBox.Shown.Clear()
-        BrandTests.UseDatabase("client-" & Guid.NewGuid().ToString("N"), Nothing)
+        TestDatabase.Create()
         For Each text As String In {"First", "Second"}
             Dim record As New SoftwarefieldEntity()
             record.Text1 = text

@@ -10,7 +10,6 @@ Imports SolnoBex.Layout
 Public Class LayoutTests
     Implements IDisposable
 
-    Private Shared ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "solnobex-layout-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly Window As New Form()
     Private ReadOnly Ui As New uiSoftwareLayout()
     Private ReadOnly Fields As New EntityCollection(Of SoftwarefieldEntity)
@@ -29,9 +28,7 @@ Public Class LayoutTests
 
     ''' <summary>A new database holding one field record per Text1 value.</summary>
     Private Shared Sub NewDatabase(ByVal ParamArray texts As String())
-        Directory.CreateDirectory(Folder)
-        Database.DataPath = Path.Combine(Folder, Guid.NewGuid().ToString("N") & ".tgr")
-        Assert.True(Database.CreateDatabase(), String.Join(vbLf, XtraMessageBox.Shown))
+        TestDatabase.Create()
         For Each text As String In texts
             Dim record As New SoftwarefieldEntity()
             record.Text1 = text
@@ -169,7 +166,7 @@ Public Class LayoutTests
         XtraMessageBox.TestAnswer = DialogResult.Yes
         Ui.Remove()
         Dim path As String = Database.DataPath
-        Database.DataPath = IO.Path.Combine(Folder, "missing", "none.tgr")
+        Database.DataPath = IO.Path.Combine(TestDatabase.NewFolder(), "missing", "none.tgr")
         Ui.Save()
         Assert.Contains(XtraMessageBox.Shown, Function(m) m.StartsWith("Save Error"))
         Assert.Single(Fields.RemovedEntitiesTracker)
