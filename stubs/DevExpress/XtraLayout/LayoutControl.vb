@@ -120,8 +120,6 @@ Namespace DevExpress.XtraLayout
 
         ''' <summary>Takes the item off the layout; it waits in the customization form.</summary>
         Public Sub HideItem(ByVal item As LayoutControlItem)
-            If item Is Nothing Then Throw New ArgumentNullException("item")
-            If Not _items.Contains(item) Then Throw New ArgumentException("The item does not belong to this layout.", "item")
             If Not item.IsShown Then Return
             item.IsShown = False
             _shown.Remove(item)

@@ -25,7 +25,6 @@ Namespace DevExpress.XtraLayout
         Friend ControlBounds As Rectangle
 
         Public Sub New(ByVal layoutControl As LayoutControl, ByVal control As System.Windows.Forms.Control)
-            If layoutControl Is Nothing Then Throw New ArgumentNullException("layoutControl")
             _owner = layoutControl
             Caption.AutoSize = False
             Caption.AutoEllipsis = True

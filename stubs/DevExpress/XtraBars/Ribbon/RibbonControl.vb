@@ -133,9 +133,6 @@ Namespace DevExpress.XtraBars.Ribbon
                 Return _selectedPage
             End Get
             Set(ByVal value As RibbonPage)
-                If value IsNot Nothing AndAlso Not _pages.Contains(value) Then
-                    Throw New ArgumentException("The page is not one of this ribbon's pages.", "value")
-                End If
                 If value Is SelectedPage Then
                     _selectedPage = value
                     Return

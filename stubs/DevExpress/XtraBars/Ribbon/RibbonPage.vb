@@ -13,24 +13,7 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As BarItem)
-            If item Is Nothing Then Throw New ArgumentNullException("item")
             MyBase.InsertItem(index, item)
-            _owner.OnChanged()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(ByVal index As Integer)
-            MyBase.RemoveItem(index)
-            _owner.OnChanged()
-        End Sub
-
-        Protected Overrides Sub SetItem(ByVal index As Integer, ByVal item As BarItem)
-            If item Is Nothing Then Throw New ArgumentNullException("item")
-            MyBase.SetItem(index, item)
-            _owner.OnChanged()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
             _owner.OnChanged()
         End Sub
     End Class
@@ -190,31 +173,8 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
 
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As RibbonPage)
-            If item Is Nothing Then Throw New ArgumentNullException("item")
             MyBase.InsertItem(index, item)
             item.Ribbon = _owner
-            _owner.OnPagesChanged()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(ByVal index As Integer)
-            Items(index).Ribbon = Nothing
-            MyBase.RemoveItem(index)
-            _owner.OnPagesChanged()
-        End Sub
-
-        Protected Overrides Sub SetItem(ByVal index As Integer, ByVal item As RibbonPage)
-            If item Is Nothing Then Throw New ArgumentNullException("item")
-            Items(index).Ribbon = Nothing
-            MyBase.SetItem(index, item)
-            item.Ribbon = _owner
-            _owner.OnPagesChanged()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            For Each page As RibbonPage In Items
-                page.Ribbon = Nothing
-            Next
-            MyBase.ClearItems()
             _owner.OnPagesChanged()
         End Sub
     End Class
@@ -235,31 +195,8 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
 
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As RibbonPageGroup)
-            If item Is Nothing Then Throw New ArgumentNullException("item")
             MyBase.InsertItem(index, item)
             item.Page = _owner
-            _owner.OnChanged()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(ByVal index As Integer)
-            Items(index).Page = Nothing
-            MyBase.RemoveItem(index)
-            _owner.OnChanged()
-        End Sub
-
-        Protected Overrides Sub SetItem(ByVal index As Integer, ByVal item As RibbonPageGroup)
-            If item Is Nothing Then Throw New ArgumentNullException("item")
-            Items(index).Page = Nothing
-            MyBase.SetItem(index, item)
-            item.Page = _owner
-            _owner.OnChanged()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            For Each group As RibbonPageGroup In Items
-                group.Page = Nothing
-            Next
-            MyBase.ClearItems()
             _owner.OnChanged()
         End Sub
     End Class

@@ -35,25 +35,5 @@ Namespace DevExpress.XtraEditors.Controls
             Next
             _owner.OnPropertiesChanged()
         End Sub
-
-        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As EditorButton)
-            MyBase.InsertItem(index, item)
-            _owner.OnPropertiesChanged()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(ByVal index As Integer)
-            MyBase.RemoveItem(index)
-            _owner.OnPropertiesChanged()
-        End Sub
-
-        Protected Overrides Sub SetItem(ByVal index As Integer, ByVal item As EditorButton)
-            MyBase.SetItem(index, item)
-            _owner.OnPropertiesChanged()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            _owner.OnPropertiesChanged()
-        End Sub
     End Class
 End Namespace
