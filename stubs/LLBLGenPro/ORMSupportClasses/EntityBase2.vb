@@ -11,9 +11,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Implements IEntity2, ISerializable, IDeserializationCallback, INotifyPropertyChanged
 
         Private _name As String
-        Private _fields As IEntityFields2
-        Private _isNew As Boolean
-        Private _isDirty As Boolean
         Private _markedForDeletion As Boolean
         Private _isDeserializing As Boolean
         Private _activeContext As Context
@@ -32,9 +29,9 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Protected Sub New(ByVal info As SerializationInfo, ByVal context As StreamingContext)
             _isDeserializing = True
             _name = info.GetString("_name")
-            _fields = CType(info.GetValue("_fields", GetType(IEntityFields2)), IEntityFields2)
-            _isNew = info.GetBoolean("_isNew")
-            _isDirty = info.GetBoolean("_isDirty")
+            Fields = CType(info.GetValue("Fields", GetType(IEntityFields2)), IEntityFields2)
+            IsNew = info.GetBoolean("IsNew")
+            IsDirty = info.GetBoolean("IsDirty")
             _markedForDeletion = info.GetBoolean("_markedForDeletion")
         End Sub
 
@@ -50,31 +47,10 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         End Sub
 
         Public Property Fields As IEntityFields2 Implements IEntity2.Fields
-            Get
-                Return _fields
-            End Get
-            Set(ByVal value As IEntityFields2)
-                _fields = value
-            End Set
-        End Property
 
         Public Property IsNew As Boolean Implements IEntity2.IsNew
-            Get
-                Return _isNew
-            End Get
-            Set(ByVal value As Boolean)
-                _isNew = value
-            End Set
-        End Property
 
         Public Property IsDirty As Boolean Implements IEntity2.IsDirty
-            Get
-                Return _isDirty
-            End Get
-            Set(ByVal value As Boolean)
-                _isDirty = value
-            End Set
-        End Property
 
         Public Property Validator As IValidator
 
@@ -109,7 +85,7 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
 #Region "Field values"
         ''' <summary>The field's value; a NULL reads as the entity's default for the field's type when asked.</summary>
         Protected Function GetValue(ByVal fieldIndex As Integer, ByVal returnDefaultIfNull As Boolean) As Object
-            Dim field As IEntityField2 = _fields(fieldIndex)
+            Dim field As IEntityField2 = Fields(fieldIndex)
             Dim value As Object = field.CurrentValue
             If returnDefaultIfNull AndAlso IsNullValue(value) Then
                 value = CreateTypeDefaultValueProvider().DefaultValue(field.DataType)
@@ -123,19 +99,19 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         End Function
 
         Friend Function SetFieldValue(ByVal fieldIndex As Integer, ByVal value As Object, ByVal performDesync As Boolean) As Boolean
-            Dim field As IEntityField2 = _fields(fieldIndex)
+            Dim field As IEntityField2 = Fields(fieldIndex)
             If ValuesAreEqual(field.CurrentValue, value) Then Return False
             field.CurrentValue = value
             field.IsChanged = True
-            _fields.IsDirty = True
-            _isDirty = True
+            Fields.IsDirty = True
+            IsDirty = True
             If performDesync AndAlso field.IsForeignKey Then PerformDesyncSetupFKFieldChange(fieldIndex)
             RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs(field.Name))
             Return True
         End Function
 
         Protected Function CheckIfCurrentFieldValueIsNull(ByVal fieldIndex As Integer) As Boolean
-            Return IsNullValue(_fields(fieldIndex).CurrentValue)
+            Return IsNullValue(Fields(fieldIndex).CurrentValue)
         End Function
 
         Friend Shared Function IsNullValue(ByVal value As Object) As Boolean
@@ -152,14 +128,14 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
 
         ''' <summary>The fields now hold what the database holds: nothing is new or changed.</summary>
         Friend Sub MarkAsFetched()
-            For i As Integer = 0 To _fields.Count - 1
-                _fields(i).DbValue = _fields(i).CurrentValue
-                _fields(i).IsChanged = False
+            For i As Integer = 0 To Fields.Count - 1
+                Fields(i).DbValue = Fields(i).CurrentValue
+                Fields(i).IsChanged = False
             Next
-            _fields.IsDirty = False
-            _fields.State = EntityState.Fetched
-            _isNew = False
-            _isDirty = False
+            Fields.IsDirty = False
+            Fields.State = EntityState.Fetched
+            IsNew = False
+            IsDirty = False
         End Sub
 
         Friend Sub OnSaved()
@@ -301,9 +277,9 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
 #Region "Serialization"
         Public Overridable Sub GetObjectData(ByVal info As SerializationInfo, ByVal context As StreamingContext) Implements ISerializable.GetObjectData
             info.AddValue("_name", _name)
-            info.AddValue("_fields", _fields, GetType(IEntityFields2))
-            info.AddValue("_isNew", _isNew)
-            info.AddValue("_isDirty", _isDirty)
+            info.AddValue("Fields", Fields, GetType(IEntityFields2))
+            info.AddValue("IsNew", IsNew)
+            info.AddValue("IsDirty", IsDirty)
             info.AddValue("_markedForDeletion", _markedForDeletion)
         End Sub
 

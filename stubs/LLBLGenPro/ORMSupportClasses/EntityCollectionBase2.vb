@@ -18,7 +18,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Implements IEntityCollection2, IContainedCollection, ISerializable, IDeserializationCallback
 
         Private _entityFactoryToUse As IEntityFactory2
-        Private _removedEntitiesTracker As IEntityCollection2
         Private _containingEntity As IEntity2
         Private _containingEntityMemberName As String
         Private _activeContext As Context
@@ -58,13 +57,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
 
         ''' <summary>The collection every entity removed from this one is added to.</summary>
         Public Property RemovedEntitiesTracker As IEntityCollection2 Implements IEntityCollection2.RemovedEntitiesTracker
-            Get
-                Return _removedEntitiesTracker
-            End Get
-            Set(ByVal value As IEntityCollection2)
-                _removedEntitiesTracker = value
-            End Set
-        End Property
 
         Public Property ActiveContext As Context
             Get
@@ -137,7 +129,7 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Protected Overrides Sub RemoveItem(ByVal index As Integer)
             Dim item As TEntity = Me(index)
             MyBase.RemoveItem(index)
-            If _removedEntitiesTracker IsNot Nothing Then _removedEntitiesTracker.Add(item)
+            If RemovedEntitiesTracker IsNot Nothing Then RemovedEntitiesTracker.Add(item)
         End Sub
 
         Public Sub GetObjectData(ByVal info As SerializationInfo, ByVal context As StreamingContext) Implements ISerializable.GetObjectData
