@@ -178,6 +178,37 @@ Public Class LayoutTests
     End Sub
 
     <Fact>
+    Public Sub EmptiedNumberAndDate_AreSavedAsNullAndTheWindowStaysUsable()
+        TestDatabase.Create()
+        Dim record As New SoftwarefieldEntity()
+        record.Number1 = 5
+        record.Date1 = New Date(2020, 3, 4)
+        Assert.True(Database.SaveEntity(record))
+        LoadData()
+        Ui.OpenCustomization()
+        For Each caption As String In {"Text1 Field", "Number1 Field", "Date1 Field"}
+            Layout.CustomizationForm.HiddenItemsList.SelectedItems.Add(Layout.Items.First(Function(i) i.Text = caption))
+        Next
+        Layout.CustomizationForm.ShowItemButton.PerformClick()
+        Ui.CloseCustomization()
+        Window.Activate()
+
+        Dim number As TextBox = Editor("Number1 Field").Controls.OfType(Of TextBox)().Single()
+        Assert.True(number.Focus())
+        number.Text = ""
+        Click(Editor("Date1 Field"), "ClearButton")
+        Ui.Save()
+
+        Dim stored As New EntityCollection(Of SoftwarefieldEntity)
+        Database.GetCollection(stored)
+        Assert.True(stored(0).TestCurrentFieldValueForNull(SoftwarefieldFieldIndex.Number1))
+        Assert.True(stored(0).TestCurrentFieldValueForNull(SoftwarefieldFieldIndex.Date1))
+        Assert.True(Editor("Text1 Field").Controls.OfType(Of TextBox)().Single().Focus())
+        LoadData()
+        Assert.Equal({"0", ""}, {Shows("Number1 Field"), Shows("Date1 Field")})
+    End Sub
+
+    <Fact>
     Public Sub Customization_PutsHiddenFieldsOnAndOffAndTheDesignIsRestored()
         Ui.Customization = False
         Assert.Null(Layout.ContextMenuStrip)

@@ -71,8 +71,8 @@ Namespace DevExpress.XtraEditors
 
         ''' <summary>
         ''' Writes EditValue to the current item of each "EditValue" binding when the item holds a
-        ''' different value. Nothing becomes the type's default for a value-type member (so a cleared
-        ''' date becomes Date.MinValue). A value the member cannot take is left unwritten.
+        ''' different value. Nothing is written as it is, for a data source whose members take it as
+        ''' NULL. A value the member cannot take is left unwritten.
         ''' </summary>
         Private Sub WriteToDataSource()
             For Each b As Binding In DataBindings
@@ -113,10 +113,7 @@ Namespace DevExpress.XtraEditors
         ''' <summary>Converts an editor value for a data member of the given type.</summary>
         Public Function ConvertTo(ByVal value As Object, ByVal targetType As Type) As Object
             Dim underlying As Type = Nullable.GetUnderlyingType(targetType)
-            If IsNull(value) OrElse (TypeOf value Is String AndAlso CStr(value).Length = 0 AndAlso targetType IsNot GetType(String)) Then
-                If targetType.IsValueType AndAlso underlying Is Nothing Then Return Activator.CreateInstance(targetType)
-                Return Nothing
-            End If
+            If IsNull(value) OrElse (TypeOf value Is String AndAlso CStr(value).Length = 0 AndAlso targetType IsNot GetType(String)) Then Return Nothing
             If underlying IsNot Nothing Then targetType = underlying
             If targetType.IsInstanceOfType(value) Then Return value
             If targetType Is GetType(Byte()) AndAlso TypeOf value Is Image Then

@@ -12,8 +12,8 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             Box.Dock = DockStyle.Fill
             AddHandler Box.TextChanged, AddressOf Box_TextChanged
-            AddHandler Box.Enter, AddressOf Box_EnterOrLeave
-            AddHandler Box.Leave, AddressOf Box_EnterOrLeave
+            AddHandler Box.Enter, Sub(sender, e) Box_EnterOrLeave(True)
+            AddHandler Box.Leave, Sub(sender, e) Box_EnterOrLeave(False)
             AddHandler Box.KeyDown, AddressOf Box_KeyDown
             Controls.Add(Box)
         End Sub
@@ -43,9 +43,13 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Friend Overrides Sub ShowEditValue()
+            ShowText(Box.Focused)
+        End Sub
+
+        Private Sub ShowText(ByVal editing As Boolean)
             _showing = True
             Try
-                Box.Text = FormatValue(Box.Focused)
+                Box.Text = FormatValue(editing)
             Finally
                 _showing = False
             End Try
@@ -61,10 +65,11 @@ Namespace DevExpress.XtraEditors
             TakeText()
         End Sub
 
-        Private Sub Box_EnterOrLeave(ByVal sender As Object, ByVal e As EventArgs)
+        Private Sub Box_EnterOrLeave(ByVal entering As Boolean)
             If Not TakesTextWhileTyping Then TakeText()
-            ' Shows the value again: the edit format on entering, the display format on leaving.
-            ShowEditValue()
+            ' Shows the value again: the edit format on entering, the display format on leaving
+            ' (the box still has the focus while it raises Leave).
+            ShowText(entering)
         End Sub
 
         Private Sub Box_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)

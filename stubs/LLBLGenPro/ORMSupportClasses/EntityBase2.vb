@@ -1,12 +1,15 @@
 ' Stand-in for SD.LLBLGen.Pro.ORMSupportClasses.EntityBase2, the base of every generated entity.
 ' An entity keeps its values and change state in its Fields; GetValue and SetValue read and write
-' them, and related entities are kept in step through the generated relations.
+' them, and related entities are kept in step through the generated relations. Data binding sees
+' an entity's properties through EntityTypeDescriptionProvider, so a NULL field binds as Nothing
+' and Nothing sets it to NULL.
 Imports System.ComponentModel
 Imports System.Runtime.Serialization
 
 Namespace SD.LLBLGen.Pro.ORMSupportClasses
 
     <Serializable()>
+    <TypeDescriptionProvider(GetType(EntityTypeDescriptionProvider))>
     Public MustInherit Class EntityBase2
         Implements IEntity2, ISerializable, IDeserializationCallback, INotifyPropertyChanged
 
@@ -293,6 +296,108 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         End Sub
 #End Region
 
+    End Class
+
+    ''' <summary>Describes an entity's properties as EntityPropertyDescriptor.</summary>
+    Friend Class EntityTypeDescriptionProvider
+        Inherits TypeDescriptionProvider
+
+        Public Sub New()
+            MyBase.New(TypeDescriptor.GetProvider(GetType(Object)))
+        End Sub
+
+        Public Overrides Function GetTypeDescriptor(ByVal objectType As Type, ByVal instance As Object) As ICustomTypeDescriptor
+            Return New EntityTypeDescriptor(MyBase.GetTypeDescriptor(objectType, instance))
+        End Function
+    End Class
+
+    Friend Class EntityTypeDescriptor
+        Inherits CustomTypeDescriptor
+
+        Public Sub New(ByVal parent As ICustomTypeDescriptor)
+            MyBase.New(parent)
+        End Sub
+
+        Public Overrides Function GetProperties() As PropertyDescriptorCollection
+            Return Wrap(MyBase.GetProperties())
+        End Function
+
+        Public Overrides Function GetProperties(ByVal attributes As Attribute()) As PropertyDescriptorCollection
+            Return Wrap(MyBase.GetProperties(attributes))
+        End Function
+
+        Private Shared Function Wrap(ByVal properties As PropertyDescriptorCollection) As PropertyDescriptorCollection
+            Return New PropertyDescriptorCollection(properties.Cast(Of PropertyDescriptor)().Select(Function(p) New EntityPropertyDescriptor(p)).ToArray())
+        End Function
+    End Class
+
+    ''' <summary>
+    ''' An entity property as data binding sees it: when the entity field of the same name is NULL
+    ''' it reads as Nothing, and Nothing or DBNull sets that field to NULL, which the property's
+    ''' own type could not hold.
+    ''' </summary>
+    Friend Class EntityPropertyDescriptor
+        Inherits PropertyDescriptor
+
+        Private ReadOnly _inner As PropertyDescriptor
+
+        Public Sub New(ByVal inner As PropertyDescriptor)
+            MyBase.New(inner)
+            _inner = inner
+        End Sub
+
+        Private Function FieldIndex(ByVal component As Object) As Integer
+            Dim entity As EntityBase2 = TryCast(component, EntityBase2)
+            If entity Is Nothing OrElse entity.Fields Is Nothing Then Return -1
+            For i As Integer = 0 To entity.Fields.Count - 1
+                If entity.Fields(i).Name = Name Then Return i
+            Next
+            Return -1
+        End Function
+
+        Public Overrides Function GetValue(ByVal component As Object) As Object
+            Dim index As Integer = FieldIndex(component)
+            If index >= 0 AndAlso EntityBase2.IsNullValue(CType(component, EntityBase2).Fields(index).CurrentValue) Then Return Nothing
+            Return _inner.GetValue(component)
+        End Function
+
+        Public Overrides Sub SetValue(ByVal component As Object, ByVal value As Object)
+            Dim index As Integer = FieldIndex(component)
+            If index >= 0 AndAlso EntityBase2.IsNullValue(value) Then
+                CType(component, EntityBase2).SetFieldValue(index, Nothing, True)
+            Else
+                _inner.SetValue(component, value)
+            End If
+        End Sub
+
+        Public Overrides ReadOnly Property ComponentType As Type
+            Get
+                Return _inner.ComponentType
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property IsReadOnly As Boolean
+            Get
+                Return _inner.IsReadOnly
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property PropertyType As Type
+            Get
+                Return _inner.PropertyType
+            End Get
+        End Property
+
+        Public Overrides Function CanResetValue(ByVal component As Object) As Boolean
+            Return False
+        End Function
+
+        Public Overrides Sub ResetValue(ByVal component As Object)
+        End Sub
+
+        Public Overrides Function ShouldSerializeValue(ByVal component As Object) As Boolean
+            Return False
+        End Function
     End Class
 
 End Namespace
