@@ -307,19 +307,24 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         End Sub
 
         Public Overrides Function GetTypeDescriptor(ByVal objectType As Type, ByVal instance As Object) As ICustomTypeDescriptor
-            Return New EntityTypeDescriptor(MyBase.GetTypeDescriptor(objectType, instance))
+            Return New EntityTypeDescriptor(MyBase.GetTypeDescriptor(objectType, instance), objectType)
         End Function
     End Class
 
     Friend Class EntityTypeDescriptor
         Inherits CustomTypeDescriptor
 
-        Public Sub New(ByVal parent As ICustomTypeDescriptor)
+        ''' <summary>The properties of each entity type: data binding asks for them on every move.</summary>
+        Private Shared ReadOnly PropertiesOfType As New Concurrent.ConcurrentDictionary(Of Type, PropertyDescriptorCollection)
+        Private ReadOnly _objectType As Type
+
+        Public Sub New(ByVal parent As ICustomTypeDescriptor, ByVal objectType As Type)
             MyBase.New(parent)
+            _objectType = objectType
         End Sub
 
         Public Overrides Function GetProperties() As PropertyDescriptorCollection
-            Return Wrap(MyBase.GetProperties())
+            Return PropertiesOfType.GetOrAdd(_objectType, Function(type) Wrap(MyBase.GetProperties()))
         End Function
 
         Public Overrides Function GetProperties(ByVal attributes As Attribute()) As PropertyDescriptorCollection
@@ -327,7 +332,7 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         End Function
 
         Private Shared Function Wrap(ByVal properties As PropertyDescriptorCollection) As PropertyDescriptorCollection
-            Return New PropertyDescriptorCollection(properties.Cast(Of PropertyDescriptor)().Select(Function(p) New EntityPropertyDescriptor(p)).ToArray())
+            Return New PropertyDescriptorCollection(properties.Cast(Of PropertyDescriptor)().Select(Function(p) New EntityPropertyDescriptor(p)).ToArray(), True)
         End Function
     End Class
 
