@@ -11,12 +11,11 @@ namespace DevExpress.XtraLayout.Helpers {
 			TabbedGroup tabbedGroup = item as TabbedGroup;
 			if(tabbedGroup != null) {
 				tabbedGroup.Owner = Owner;
-				// A tabbed group must already sit in a parent group, because its pages take that
-				// same parent.
-				if(tabbedGroup.Parent == null) throw new LayoutControlInternalException("tabbed group has no parent");
+				// The pages take the tabbed group's parent group. A tabbed group that sits in no
+				// group yet, such as a hidden one, leaves its pages' parent as it is.
 				foreach(LayoutGroup page in tabbedGroup.TabPages) {
 					page.SetTabbedGroupParent(tabbedGroup);
-					page.Parent = tabbedGroup.Parent;
+					if(tabbedGroup.Parent != null) page.Parent = tabbedGroup.Parent;
 					page.Owner = Owner;
 				}
 			}
