@@ -215,6 +215,16 @@ Public Class DataTests
         Builder.GetSoftwareFields(withFields)
         Assert.Equal("of the software", withFields.Softwarefield.Single().Text1)
         Assert.Equal(0, withFields.Banner.Count)
+
+        ' Setting a record's Software again to the one it is linked to leaves the link unchanged.
+        Dim banner As BannerEntity = withBanners.Banner(0)
+        banner.Software = withBanners
+        Dim record As SoftwarefieldEntity = withFields.Softwarefield(0)
+        record.Software = withFields
+        Assert.Contains(banner, withBanners.Banner)
+        Assert.Contains(record, withFields.Softwarefield)
+        Assert.False(banner.IsDirty)
+        Assert.False(record.IsDirty)
     End Sub
 
     <Fact>

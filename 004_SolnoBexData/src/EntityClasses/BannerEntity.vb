@@ -343,6 +343,8 @@ Namespace EntityClasses
 		''' <summary>setups the sync logic for member _software</summary>
 		''' <param name="relatedEntity">Instance to set as the related entity of type entityType</param>
 		Private Sub SetupSyncSoftware(ByVal relatedEntity As SD.LLBLGen.Pro.ORMSupportClasses.IEntity2)
+			' Setting the Software that is already linked keeps the link as it is.
+			If _software Is relatedEntity Then Exit Sub
 			' The previous link, including its AfterSave subscription, is removed first. Switching
 			' from one Software to another then never leaves handlers on both.
 			DesetupSyncSoftware(True, True)

@@ -1082,7 +1082,9 @@ Namespace EntityClasses
 		''' <summary>setups the sync logic for member _software</summary>
 		''' <param name="relatedEntity">Instance to set as the related entity of type entityType</param>
 		Private Sub SetupSyncSoftware(ByVal relatedEntity As IEntity2)
-			' Any previous Software is released first, with the related entity signalled and
+			' The Software already held is kept as it is.
+			If _software Is relatedEntity Then Exit Sub
+			' Any other previous Software is released first, with the related entity signalled and
 			' Softwareid reset, so the entity never holds two links. The new one is then attached.
 			DesetupSyncSoftware(True, True)
 			_software = CType(relatedEntity, SoftwareEntity)
