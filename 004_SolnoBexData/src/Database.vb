@@ -60,6 +60,7 @@ Public Class Database
 
     Public Shared Function CloseAllConnections() As Boolean
         FbConnection.ClearAllPools()
+        Return True
     End Function
 
 #End Region
@@ -120,7 +121,7 @@ Public Class Database
     ''' </summary>
     Private Shared Function GenerateDatabase(ByVal Path As String) As Boolean
 
-        Dim SQLReader As TextReader
+        Dim SQLReader As TextReader = Nothing
         Try
             ' Pooled connections are released first so none still holds the file that is about to
             ' be deleted.
@@ -138,14 +139,15 @@ Public Class Database
             ' On failure the new, partly scripted file stays on disk; pools are cleared so it is
             ' not held open.
             If RunScript(SQLReader) = False Then
-                SQLReader = Nothing
                 ClearAllPools()
                 Return (False)
             End If
-            SQLReader = Nothing
             Return (True)
         Catch ex As Exception
             XtraMessageBox.Show(ex.ToString, "Database Creation Error")
+        Finally
+            ' The reader, and the resource stream under it, are closed on every path.
+            If SQLReader IsNot Nothing Then SQLReader.Close()
         End Try
 
     End Function

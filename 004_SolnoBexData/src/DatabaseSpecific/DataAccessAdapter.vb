@@ -146,11 +146,12 @@ Namespace DatabaseSpecific
 				selectCommand.Transaction = DirectCast(MyBase.PhysicalTransaction, FbTransaction)
 			End If
 			selectCommand.CommandType = CommandType.StoredProcedure
-			' An exception from Fill propagates after the command is disposed. Otherwise the
-			' method returns True.
+			' An exception from Fill propagates after the adapter and the command are disposed.
+			' Otherwise the method returns True.
+			Dim dataAdapterToUse As FbDataAdapter = Nothing
 			Try
 				' CreateNewPhysicalDataAdapter must return an FbDataAdapter, or this cast throws.
-				Dim dataAdapterToUse As FbDataAdapter = DirectCast(CreateNewPhysicalDataAdapter(), FbDataAdapter)
+				dataAdapterToUse = DirectCast(CreateNewPhysicalDataAdapter(), FbDataAdapter)
 				dataAdapterToUse.SelectCommand = selectCommand
 				For i As Integer = 0 To parameters.Length - 1
 					' Nothing entries are skipped, so a caller may leave unused positions in the
@@ -162,8 +163,8 @@ Namespace DatabaseSpecific
 				
 				'Execute stored procedure that fills tableToFill
 				dataAdapterToUse.Fill(tableToFill)
-				dataAdapterToUse.Dispose()
 			Finally
+				If Not (dataAdapterToUse Is Nothing) Then dataAdapterToUse.Dispose()
 				' Close command
 				selectCommand.Dispose()
 			End Try
@@ -198,8 +199,14 @@ Namespace DatabaseSpecific
 				End If
 			Next
 			
-			'Execute stored procedure that fills dataSetToFill
-			dataAdapterToUse.Fill(dataSetToFill)
+			'Execute stored procedure that fills dataSetToFill; the adapter and the command are
+			'disposed whether it succeeds or throws
+			Try
+				dataAdapterToUse.Fill(dataSetToFill)
+			Finally
+				dataAdapterToUse.Dispose()
+				selectCommand.Dispose()
+			End Try
 
 			' Return result
 			Return True
