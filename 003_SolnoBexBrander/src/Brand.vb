@@ -167,6 +167,8 @@ Public NotInheritable Class Brand
             myWebRequest = Nothing
             Return True
         Catch ex As Exception
+            ' An error status still brings a response, which is closed to release its connection.
+            If TypeOf ex Is WebException AndAlso CType(ex, WebException).Response IsNot Nothing Then CType(ex, WebException).Response.Close()
             myWebRequest = Nothing
             Return False
         End Try
