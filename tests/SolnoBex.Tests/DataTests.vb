@@ -216,13 +216,17 @@ Public Class DataTests
         Assert.Equal("of the software", withFields.Softwarefield.Single().Text1)
         Assert.Equal(0, withFields.Banner.Count)
 
-        ' Setting a record's Software again to the one it is linked to leaves the link unchanged.
+        ' Adding a record again to its Software's collection, which here allows that, leaves its
+        ' link unchanged.
         Dim banner As BannerEntity = withBanners.Banner(0)
-        banner.Software = withBanners
+        withBanners.Banner.DoNotPerformAddIfPresent = False
+        withBanners.Banner.Add(banner)
         Dim record As SoftwarefieldEntity = withFields.Softwarefield(0)
-        record.Software = withFields
-        Assert.Contains(banner, withBanners.Banner)
-        Assert.Contains(record, withFields.Softwarefield)
+        withFields.Softwarefield.DoNotPerformAddIfPresent = False
+        withFields.Softwarefield.Add(record)
+        Assert.Same(withBanners, banner.Software)
+        Assert.Same(withFields, record.Software)
+        Assert.Equal(New BannerEntity() {banner, banner}, withBanners.Banner)
         Assert.False(banner.IsDirty)
         Assert.False(record.IsDirty)
     End Sub

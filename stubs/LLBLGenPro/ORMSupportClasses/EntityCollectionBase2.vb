@@ -73,8 +73,8 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
 
         Public Property ConcurrencyPredicateFactoryToUse As IConcurrencyPredicateFactory
 
-        ''' <summary>When True, Add leaves out an entity the collection already holds.</summary>
-        Public Property DoNotPerformAddIfPresent As Boolean
+        ''' <summary>When True, the default, Add leaves out an entity the collection already holds.</summary>
+        Public Property DoNotPerformAddIfPresent As Boolean = True
 
         Public Property Capacity As Integer
             Get
