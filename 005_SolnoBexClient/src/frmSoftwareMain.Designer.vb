@@ -23,7 +23,7 @@ Partial Class frmSoftwareMain
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmSoftwareMain))
         Me.RibbonControl = New DevExpress.XtraBars.Ribbon.RibbonControl()
         Me.itmNew = New DevExpress.XtraBars.BarButtonItem()
-        Me.irmDelete = New DevExpress.XtraBars.BarButtonItem()
+        Me.itmDelete = New DevExpress.XtraBars.BarButtonItem()
         Me.itmRefresh = New DevExpress.XtraBars.BarButtonItem()
         Me.itmClose = New DevExpress.XtraBars.BarButtonItem()
         Me.itmPrevious = New DevExpress.XtraBars.BarButtonItem()
@@ -51,7 +51,7 @@ Partial Class frmSoftwareMain
         '
         Me.RibbonControl.ApplicationButtonKeyTip = ""
         Me.RibbonControl.ApplicationIcon = My.Resources.Resources.TigerBlue32
-        Me.RibbonControl.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.itmNew, Me.irmDelete, Me.itmRefresh, Me.itmClose, Me.itmPrevious, Me.itmNext, Me.itmBanner, Me.itmSave, Me.itmPrint})
+        Me.RibbonControl.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.itmNew, Me.itmDelete, Me.itmRefresh, Me.itmClose, Me.itmPrevious, Me.itmNext, Me.itmBanner, Me.itmSave, Me.itmPrint})
         Me.RibbonControl.Location = New System.Drawing.Point(0, 0)
         Me.RibbonControl.MaxItemId = 9
         Me.RibbonControl.Name = "RibbonControl"
@@ -68,12 +68,12 @@ Partial Class frmSoftwareMain
         Me.itmNew.LargeGlyph = My.Resources.Resources.New32
         Me.itmNew.Name = "itmNew"
         '
-        'irmDelete
+        'itmDelete
         '
-        Me.irmDelete.Caption = "Delete"
-        Me.irmDelete.Id = 1
-        Me.irmDelete.LargeGlyph = My.Resources.Resources.Delete32
-        Me.irmDelete.Name = "irmDelete"
+        Me.itmDelete.Caption = "Delete"
+        Me.itmDelete.Id = 1
+        Me.itmDelete.LargeGlyph = My.Resources.Resources.Delete32
+        Me.itmDelete.Name = "itmDelete"
         '
         'itmRefresh
         '
@@ -152,7 +152,7 @@ Partial Class frmSoftwareMain
         Me.RibbonPageGroup1.ItemLinks.Add(Me.itmSave)
         Me.RibbonPageGroup1.ItemLinks.Add(Me.itmRefresh)
         Me.RibbonPageGroup1.ItemLinks.Add(Me.itmPrint)
-        Me.RibbonPageGroup1.ItemLinks.Add(Me.irmDelete)
+        Me.RibbonPageGroup1.ItemLinks.Add(Me.itmDelete)
         Me.RibbonPageGroup1.ItemLinks.Add(Me.itmClose)
         Me.RibbonPageGroup1.KeyTip = ""
         Me.RibbonPageGroup1.Name = "RibbonPageGroup1"
@@ -242,7 +242,7 @@ Partial Class frmSoftwareMain
     Friend WithEvents RibbonStatusBar As DevExpress.XtraBars.Ribbon.RibbonStatusBar
     Friend WithEvents ClientPanel As DevExpress.XtraEditors.PanelControl
     Friend WithEvents itmNew As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents irmDelete As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmDelete As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents itmRefresh As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents itmClose As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents DefaultLookAndFeel1 As DevExpress.LookAndFeel.DefaultLookAndFeel

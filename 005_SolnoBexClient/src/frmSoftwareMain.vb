@@ -73,7 +73,7 @@ Public Class frmSoftwareMain
         UiLayout1.FieldCollection = Fields
     End Sub
 
-    Private Sub irmDelete_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles irmDelete.ItemClick
+    Private Sub itmDelete_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmDelete.ItemClick
         UiLayout1.Remove()
     End Sub
 

@@ -137,10 +137,10 @@ Public Class SoftwareMainTests
         Assert.Equal({"First", "Second", "Third"}, StoredTexts())
 
         XtraMessageBox.TestAnswer = DialogResult.No
-        Main.irmDelete.PerformClick()
+        Main.itmDelete.PerformClick()
         Assert.Equal(3, Main.UiLayout1.FieldCollection.Count)
         XtraMessageBox.TestAnswer = DialogResult.Yes
-        Main.irmDelete.PerformClick()
+        Main.itmDelete.PerformClick()
         Assert.Equal(2, Main.UiLayout1.FieldCollection.Count)
         Main.itmSave.PerformClick()
         Assert.Equal(2, StoredTexts().Length)
