@@ -10,8 +10,8 @@ Public Class LayoutItem
 
     Protected Layout As LayoutControl
 
-    Public Sub New(ByVal item As LayoutControl)
-        Layout = item
+    Public Sub New(ByVal layoutControl As LayoutControl)
+        Layout = layoutControl
     End Sub
 
     ''' <summary>
@@ -68,9 +68,9 @@ Public Class LayoutItem
         ' "c2" is the .NET currency format with two decimals. UseMaskAsDisplayFormat keeps the
         ' same formatting when the editor is not being edited, and NullText is what shows while
         ' the value is empty.
-        CType(calc.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).Mask.EditMask = "c2"
-        CType(calc.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).Mask.UseMaskAsDisplayFormat = True
-        CType(calc.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).NullText = "0.00"
+        calc.Properties.Mask.EditMask = "c2"
+        calc.Properties.Mask.UseMaskAsDisplayFormat = True
+        calc.Properties.NullText = "0.00"
         Return calc
 
     End Function
@@ -78,9 +78,9 @@ Public Class LayoutItem
     Public Function PercentageTextBox(ByVal name As String) As DevExpress.XtraEditors.CalcEdit
 
         Dim calc As CalcEdit = CalcEdit(name)
-        CType(calc.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).Mask.EditMask = "p"
-        CType(calc.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).Mask.UseMaskAsDisplayFormat = True
-        CType(calc.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).NullText = "0"
+        calc.Properties.Mask.EditMask = "p"
+        calc.Properties.Mask.UseMaskAsDisplayFormat = True
+        calc.Properties.NullText = "0"
         Return calc
 
     End Function
@@ -88,9 +88,9 @@ Public Class LayoutItem
     Public Function DecimalTextBox(ByVal name As String) As DevExpress.XtraEditors.CalcEdit
 
         Dim calc As CalcEdit = CalcEdit(name)
-        CType(calc.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).Mask.EditMask = "n2"
-        CType(calc.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).Mask.UseMaskAsDisplayFormat = True
-        CType(calc.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).NullText = "0.00"
+        calc.Properties.Mask.EditMask = "n2"
+        calc.Properties.Mask.UseMaskAsDisplayFormat = True
+        calc.Properties.NullText = "0.00"
         Return calc
 
     End Function
@@ -98,23 +98,23 @@ Public Class LayoutItem
     Public Function NumberTextBox(ByVal name As String) As DevExpress.XtraEditors.CalcEdit
 
         Dim calc As CalcEdit = CalcEdit(name)
-        CType(calc.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).Mask.EditMask = "n0"
-        CType(calc.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).Mask.UseMaskAsDisplayFormat = True
-        CType(calc.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).NullText = "0"
+        calc.Properties.Mask.EditMask = "n0"
+        calc.Properties.Mask.UseMaskAsDisplayFormat = True
+        calc.Properties.NullText = "0"
         Return calc
 
     End Function
 
     Public Function DateBox(ByVal name As String) As DevExpress.XtraEditors.DateEdit
 
-        Dim date0 As New DateEdit
-        date0.EditValue = Nothing
+        Dim dateEdit As New DateEdit
+        dateEdit.EditValue = Nothing
         ' The Clear button lets the user set the date back to empty.
-        date0.Properties.Buttons.AddRange(New EditorButton() {New EditorButton(ButtonPredefines.Clear)})
-        date0.StyleController = Layout
-        date0.Name = name.Replace(" ", String.Empty)
-        AddControl(date0, name)
-        Return date0
+        dateEdit.Properties.Buttons.AddRange(New EditorButton() {New EditorButton(ButtonPredefines.Clear)})
+        dateEdit.StyleController = Layout
+        dateEdit.Name = name.Replace(" ", String.Empty)
+        AddControl(dateEdit, name)
+        Return dateEdit
 
     End Function
 
