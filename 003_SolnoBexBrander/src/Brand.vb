@@ -18,7 +18,6 @@ Public NotInheritable Class Brand
     Private Shared MyBrand As New Brand
 
     Public Sub New()
-        Dim Stream As System.IO.MemoryStream
         Dim Reader As New EntityCollection(Of SoftwareEntity)
         Try
             Database.GetCollection(Reader)
@@ -56,7 +55,6 @@ Public NotInheritable Class Brand
             ' the failure keep their values, and the rest stay Nothing.
             XtraMessageBox.Show(ex.ToString, "Software Error")
         Finally
-            Stream = Nothing
             Reader = Nothing
         End Try
     End Sub

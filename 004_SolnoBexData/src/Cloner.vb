@@ -11,7 +11,7 @@ Public Class Cloner
     Private Shared Function CloneObject(ByVal o As Object) As Object
         Dim memoryStream As New MemoryStream
         Dim context As New StreamingContext(StreamingContextStates.Clone)
-        Dim deserializationStream As Object
+        Dim deserializedObject As Object
         Dim binaryFormatter As New BinaryFormatter(Nothing, context)
 
         binaryFormatter.Serialize(memoryStream, o)
@@ -19,9 +19,9 @@ Public Class Cloner
         ' Serializing leaves the position at the end; rewinding lets Deserialize read from the
         ' start.
         memoryStream.Seek(0, SeekOrigin.Begin)
-        deserializationStream = binaryFormatter.Deserialize(memoryStream)
+        deserializedObject = binaryFormatter.Deserialize(memoryStream)
         memoryStream.Close()
-        Return deserializationStream
+        Return deserializedObject
     End Function
 
     Private Shared Sub ResetEntityAsNew(ByVal Entity As IEntity2)
